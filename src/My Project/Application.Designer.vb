@@ -1,0 +1,20 @@
+Namespace My
+
+    ''' <summary>
+    ''' The start of the program: frmAlarm is the main form, and the options are saved on exit.
+    ''' </summary>
+    Partial Friend Class MyApplication
+
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = My.Forms.frmAlarm
+        End Sub
+    End Class
+End Namespace
