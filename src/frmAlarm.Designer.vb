@@ -346,6 +346,7 @@ Partial Class frmAlarm
         '
         'optChkStatusBarDate
         '
+        Me.optChkStatusBarDate.Checked = My.MySettings.Default.vSBDate
         Me.optChkStatusBarDate.CheckOnClick = True
         Me.optChkStatusBarDate.Name = "optChkStatusBarDate"
         Me.optChkStatusBarDate.Size = New System.Drawing.Size(235, 22)
@@ -358,6 +359,7 @@ Partial Class frmAlarm
         '
         'optChkHideDate
         '
+        Me.optChkHideDate.Checked = My.MySettings.Default.vHideDate
         Me.optChkHideDate.CheckOnClick = True
         Me.optChkHideDate.Name = "optChkHideDate"
         Me.optChkHideDate.Size = New System.Drawing.Size(235, 22)
@@ -365,6 +367,7 @@ Partial Class frmAlarm
         '
         'optChkHideTime
         '
+        Me.optChkHideTime.Checked = My.MySettings.Default.vHideTime
         Me.optChkHideTime.CheckOnClick = True
         Me.optChkHideTime.Name = "optChkHideTime"
         Me.optChkHideTime.Size = New System.Drawing.Size(235, 22)
