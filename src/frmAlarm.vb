@@ -135,6 +135,34 @@ Public Class frmAlarm
         End If
     End Sub
 
+    ''' <summary>
+    ''' Fills the hour list with the 24-hour clock, 00 to 23, if it
+    ''' holds the 12-hour clock, keeping the chosen hour.
+    ''' </summary>
+    Private Sub s24HourChecked()
+        If cmbHour.Items.Contains("00") Then Exit Sub
+        Dim vIndex As Integer = cmbHour.SelectedIndex
+        cmbHour.Items.Clear()
+        For vHour As Integer = 0 To 23
+            cmbHour.Items.Add(Format(vHour, "00"))
+        Next
+        cmbHour.SelectedIndex = vIndex
+    End Sub
+
+    ''' <summary>
+    ''' Fills the hour list with the 12-hour clock, 12 AM to 11 PM, if
+    ''' it holds the 24-hour clock, keeping the chosen hour.
+    ''' </summary>
+    Private Sub s24HourUnchecked()
+        If cmbHour.Items.Contains("12 AM") Then Exit Sub
+        Dim vIndex As Integer = cmbHour.SelectedIndex
+        cmbHour.Items.Clear()
+        For vHour As Integer = 0 To 23
+            cmbHour.Items.Add(Format((vHour + 11) Mod 12 + 1, "00") & If(vHour < 12, " AM", " PM"))
+        Next
+        cmbHour.SelectedIndex = vIndex
+    End Sub
+
     '===============================================================
     '=-------------------------MAIN REGION------------------------=
     '===============================================================
