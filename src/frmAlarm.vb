@@ -270,8 +270,8 @@ Public Class frmAlarm
         ' and the close cancelled, so the alarm keeps running.
         If DoClose = False Then
             ' On Windows shutdown DoClose is set first, so a later closing pass takes the Else
-            ' branch and is not cancelled.
-            If e.CloseReason = CloseReason.WindowsShutDown Then : DoClose = True : Application.Exit()
+            ' branch, and this one leaves before cancelling the close.
+            If e.CloseReason = CloseReason.WindowsShutDown Then : DoClose = True : Application.Exit() : Exit Sub
             End If
             ' Minimize the window, set the context menu for the tray icon,
             ' don't display the form, and cancel the form close.
@@ -393,9 +393,9 @@ Public Class frmAlarm
         ' culture. Any format sUpdateDisplay writes, such as "07:30:00 PM" or "19:30:00", must
         ' stay parseable.
         Dim vTmp As Date = CDate(tslAlarmTime.Text)
-        vPresent = CDate(DateString & " " & vTmp)
+        vPresent = Today.Add(vTmp.TimeOfDay)
         If vTmp < TimeOfDay Then
-            vPresent = CDate(DateString & " " & vTmp)
+            vPresent = Today.Add(vTmp.TimeOfDay)
             vPresent = DateAdd(DateInterval.Day, 1, vPresent)
         ElseIf TimeOfDay = vTmp Then
             ' Same steps as sStop, so the alarm fires once and must be started again.

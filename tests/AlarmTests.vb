@@ -7,6 +7,7 @@ Public Class AlarmTests
     Implements IDisposable
 
     Private vForm As frmAlarm
+    Private ReadOnly vCulture As CultureInfo = CultureInfo.CurrentCulture
 
     ' Opens the main window as the program does, with the options at their defaults.
     Private Function Open() As frmAlarm
@@ -29,6 +30,7 @@ Public Class AlarmTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If vForm IsNot Nothing Then vForm.Dispose()
+        Threading.Thread.CurrentThread.CurrentCulture = vCulture
     End Sub
 
     <Fact>
@@ -91,8 +93,12 @@ Public Class AlarmTests
         Return vAt.AddMilliseconds(-vAt.Millisecond)
     End Function
 
-    <Fact>
-    Public Sub AlarmGoesOffAtItsSecondAndStopsItself()
+    ' Under en-GB dates are read day first, so the alarm tick must not write the date month first.
+    <Theory>
+    <InlineData("en-US")>
+    <InlineData("en-GB")>
+    Public Sub AlarmGoesOffAtItsSecondAndStopsItself(ByVal vCulture As String)
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo(vCulture)
         Dim f = Open()
         f.optChkDisablePopup.PerformClick()
         Dim vAt As Date = StartAlarmSoon(f)
