@@ -387,17 +387,11 @@ Public Class frmAlarm
     ''' Disables the stop button.
     ''' </summary>
     Private Sub tmrAlarm_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrAlarm.Tick
-        Dim vPresent As Date
-        vPresent = Today
         ' The alarm time is read back from the label text and parsed with CDate under the current
         ' culture. Any format sUpdateDisplay writes, such as "07:30:00 PM" or "19:30:00", must
         ' stay parseable.
-        Dim vTmp As Date = CDate(tslAlarmTime.Text)
-        vPresent = Today.Add(vTmp.TimeOfDay)
-        If vTmp < TimeOfDay Then
-            vPresent = Today.Add(vTmp.TimeOfDay)
-            vPresent = DateAdd(DateInterval.Day, 1, vPresent)
-        ElseIf TimeOfDay = vTmp Then
+        Dim vAlarmTime As Date = CDate(tslAlarmTime.Text)
+        If TimeOfDay = vAlarmTime Then
             ' Same steps as sStop, so the alarm fires once and must be started again.
             cmdStop.Enabled = False
             fileStop.Enabled = False
@@ -416,7 +410,7 @@ Public Class frmAlarm
                 Me.WindowState = FormWindowState.Normal
                 System.Media.SystemSounds.Asterisk.Play()
                 If txtMessage.Text <> "" Then
-                    MsgBox(CStr(txtMessage.Text))
+                    MsgBox(txtMessage.Text)
                 Else
                     MsgBox("Time's up.")
                 End If
